@@ -1,6 +1,17 @@
 Partial Public Class MITETrainer
     Inherits System.Windows.Forms.Form
 
+    ' Tag headers written before each record's value: the low byte of the name's length, then the name.
+    Public BAGdamage() As String = {"06", "44", "61", "6D", "61", "67", "65"}
+    Public BAGsubtype() As String = {"07", "73", "75", "62", "74", "79", "70", "65"}
+    Public BAGSlot() As String = {"04", "53", "6C", "6F", "74"}
+    Public BAGid() As String = {"02", "69", "64"}
+    Public BAGCount() As String = {"05", "43", "6F", "75", "6E", "74"}
+    ' IDs whose count is drawn from 1 to 64 when 数量随机 is ticked.
+    Public ItemIDOnly() As Integer = {1, 3, 4, 5, 12, 13, 17, 20, 263, 264, 265, 266, 280, 331}
+    ' The save's own 51 bytes before the sacred_ name, put back after the items when they hold the mite block.
+    Public MagicMod(50) As Byte
+
     ''' <summary>
     ''' Output is the bytes up to StartTime4, then one rebuilt record group per non-empty slot, then
     ''' an optional 51-byte block, then every byte from StartTime to the end of the old data.
@@ -34,7 +45,6 @@ Partial Public Class MITETrainer
         ' text, e.g. byte 10 gives Hex "A", padded to "0A".
         Dim M(0) As Byte
         M = My.Computer.FileSystem.ReadAllBytes(Path1)
-        Dim HEX As String = ""
         Dim bcd As Long
         Dim aa1End As Long, aa3Start As Long
         Dim c As Long, d As Long
@@ -92,6 +102,7 @@ Partial Public Class MITETrainer
         For d = 0 To KeyLength
             b(d) = M(StartTime + d)
         Next
+        Array.Copy(M, StartTime - 51, MagicMod, 0, 51)
         ReDim Preserve M(StartTime4)
         bcd = StartTime4
         '开始循环写入

@@ -12,6 +12,16 @@ Partial Public Class MITETrainer
     ''' </summary>
     Public NEUD As ArrayList
 
+    Public Sub New()
+        InitializeComponent()
+        NEUD = New ArrayList From {NumericUpDown00, NumericUpDown01, NumericUpDown02, NumericUpDown03, NumericUpDown04, NumericUpDown05, _
+            NumericUpDown06, NumericUpDown07, NumericUpDown08, NumericUpDown09, NumericUpDown0A, NumericUpDown0B, NumericUpDown0C, _
+            NumericUpDown0D, NumericUpDown0E, NumericUpDown0F, NumericUpDown10, NumericUpDown11, NumericUpDown12, NumericUpDown13, _
+            NumericUpDown14, NumericUpDown15, NumericUpDown16, NumericUpDown17, NumericUpDown18, NumericUpDown19, NumericUpDown1A, _
+            NumericUpDown1B, NumericUpDown1C, NumericUpDown1D, NumericUpDown1E, NumericUpDown1F, NumericUpDown20, NumericUpDown21, _
+            NumericUpDown22, NumericUpDown23, NumericUpDown64, NumericUpDown65, NumericUpDown66, NumericUpDown67}
+    End Sub
+
     Private Sub ButtonTest_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonTest.Click
         TextBoxInfo.Text = ""
         Dim slot0, slot1, ZJLVL As Long, ZJLVLs As String = ""
@@ -189,5 +199,15 @@ Partial Public Class MITETrainer
         For I = 1 To 35 Step 1
             NEUD(I).Value = (NEUD(0).Value)
         Next
+    End Sub
+    Public Sub DecompressFile(ByVal source As String, ByVal target As String)
+        Using Input As New IO.Compression.GZipStream(IO.File.OpenRead(source), IO.Compression.CompressionMode.Decompress), Output As IO.FileStream = IO.File.Create(target)
+            Input.CopyTo(Output)
+        End Using
+    End Sub
+    Public Sub CompressFile(ByVal source As String, ByVal target As String)
+        Using Input As IO.FileStream = IO.File.OpenRead(source), Output As New IO.Compression.GZipStream(IO.File.Create(target), IO.Compression.CompressionMode.Compress)
+            Input.CopyTo(Output)
+        End Using
     End Sub
 End Class
