@@ -28,13 +28,15 @@ Partial Public Class MITETrainer
         Dim StartTime3 As Long, StartTime4 As Long, StartTime5 As Long, StartTime As Long
         Try
             ' The .dat is renamed to .gz only so DecompressFile can take it, then renamed back, so
-            ' the packed save keeps its name; if any step throws, the message is shown and the run
-            ' goes on to the existence check below.
+            ' the packed save keeps its name; if any step throws, the message is shown, a .gz left
+            ' by the first step is renamed back to .dat and the run stops.
             My.Computer.FileSystem.RenameFile(Path2, NameA & ".gz")
             DecompressFile(PathA & "\" & NameA & ".gz", Path1)
             My.Computer.FileSystem.RenameFile(PathA & "\" & NameA & ".gz", NameA & ".dat")
         Catch ex As Exception
             MsgBox("0x1:解密失败！")
+            If My.Computer.FileSystem.FileExists(PathA & "\" & NameA & ".gz") And Not My.Computer.FileSystem.FileExists(Path2) Then My.Computer.FileSystem.RenameFile(PathA & "\" & NameA & ".gz", NameA & ".dat")
+            Exit Sub
         End Try
         TextBoxInfo.AppendText(TimeOfDay & " 解密" + vbCrLf)
         If My.Computer.FileSystem.FileExists(Application.StartupPath + "\" + NameA) = False Then
@@ -247,15 +249,16 @@ Partial Public Class MITETrainer
         ' The old file was deleted just before, so appending here writes a fresh file.
         My.Computer.FileSystem.WriteAllBytes(Application.StartupPath + "\" + NameA, Writing, True)
         Try
-            ' Packing mirrors unpacking: the old .dat is removed, the raw file is packed to .gz
-            ' and renamed to .dat, and then the raw copy is deleted.
-            If My.Computer.FileSystem.FileExists(Path2) Then My.Computer.FileSystem.DeleteFile(Path2)
+            ' Packing mirrors unpacking: the raw file is packed to .gz, the old .dat is removed,
+            ' the .gz is renamed to .dat, and then the raw copy is deleted.
             CompressFile(Path1, PathA & "\" & NameA & ".gz")
+            If My.Computer.FileSystem.FileExists(Path2) Then My.Computer.FileSystem.DeleteFile(Path2)
             My.Computer.FileSystem.RenameFile(PathA & "\" & NameA & ".gz", NameA & ".dat")
             If My.Computer.FileSystem.FileExists(Application.StartupPath + "\" + NameA) Then My.Computer.FileSystem.DeleteFile(Application.StartupPath + "\" + NameA)
         Catch ex As Exception
             TextBoxInfo.AppendText(TimeOfDay & " 中断：加密失败")
             MsgBox("0x2:加密失败！")
+            Exit Sub
         End Try
         TextBoxInfo.AppendText(TimeOfDay & " 完成" + vbCrLf)
         Dim expiredTime As DateTime = Now

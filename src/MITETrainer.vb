@@ -41,13 +41,15 @@ Partial Public Class MITETrainer
         End If
         Try
             ' The .dat file is renamed to .gz before DecompressFile reads it, and the raw output
-            ' goes to the path without an extension. The name is then set back to .dat.
+            ' goes to the path without an extension. The name is then set back to .dat, also when
+            ' unpacking fails.
             My.Computer.FileSystem.RenameFile(NewPath, NameA & ".gz")
             DecompressFile(NewPath2, OldPath)
             My.Computer.FileSystem.RenameFile(NewPath2, NameA & ".dat")
 
         Catch ex As Exception
             MsgBox("0x1:解密失败！")
+            If My.Computer.FileSystem.FileExists(NewPath2) And Not My.Computer.FileSystem.FileExists(NewPath) Then My.Computer.FileSystem.RenameFile(NewPath2, NameA & ".dat")
             Exit Sub
         End Try
         Dim BinaryNameA() As Byte = My.Computer.FileSystem.ReadAllBytes(OldPath)
@@ -79,8 +81,13 @@ Partial Public Class MITETrainer
                 slot1 = I + 11
             End If
         Next
-        ' Both inputs are checked before any byte is changed, so a bad entry leaves the data
-        ' untouched.
+        If slot0 = 0 Or slot1 = 0 Then
+            TextBoxInfo.AppendText(TimeOfDay & " 中断：找不到数值")
+            MsgBox("存档中找不到 tool_level 或 tool_exp", , "中断")
+            Exit Sub
+        End If
+        ' Both markers and both inputs are checked before any byte is changed, so a bad entry
+        ' leaves the data untouched.
         If IsNumeric(TextBoxZJlvl.Text) <> True Then
             TextBoxInfo.AppendText(TimeOfDay & " 中断：不是数字")
             MsgBox("输入的内容不是数字", , "中断")
@@ -134,15 +141,17 @@ Partial Public Class MITETrainer
         If My.Computer.FileSystem.FileExists(Application.StartupPath & "\" & NameA) = True Then My.Computer.FileSystem.DeleteFile(Application.StartupPath & "\" & NameA)
         My.Computer.FileSystem.WriteAllBytes(Application.StartupPath & "\" & NameA, BinaryNameA, True)
         Try
-            ' The old .dat file must be gone before the new .gz can be renamed to .dat. The raw
-            ' file is removed only after compression and renaming succeed.
-            If My.Computer.FileSystem.FileExists(NewPath) = True Then My.Computer.FileSystem.DeleteFile(NewPath)
+            ' The old .dat file must be gone before the new .gz can be renamed to .dat, and is
+            ' deleted only once the .gz is written. The raw file is removed only after
+            ' compression and renaming succeed.
             CompressFile(OldPath, NewPath2)
+            If My.Computer.FileSystem.FileExists(NewPath) = True Then My.Computer.FileSystem.DeleteFile(NewPath)
             My.Computer.FileSystem.RenameFile(NewPath2, NameA & ".dat")
             If My.Computer.FileSystem.FileExists(Application.StartupPath & "\" & NameA) = True Then My.Computer.FileSystem.DeleteFile(Application.StartupPath & "\" & NameA)
         Catch ex As Exception
             TextBoxInfo.AppendText(TimeOfDay & " 中断：加密失败")
             MsgBox("0x2:加密失败！")
+            Exit Sub
         End Try
         TextBoxInfo.AppendText(TimeOfDay & " 写入完成" & vbNewLine)
     End Sub

@@ -40,18 +40,22 @@ Public Class BagRewriteTests
         Assert.Equal({1, 1, 1, 1}, counts.Skip(36).Select(Function(c) CInt(c)))
     End Sub
 
-    <Fact>
-    Public Sub EmptyBagStopsAndLeavesSave()
-        WriteSave(Name, Save({}))
-        Dim packed = IO.File.ReadAllBytes(SavePath(Name))
+    ''' <summary>An empty bag, and a .dat that is not gzip (unpacking fails): both stop with one message and keep the save as it was, under its name.</summary>
+    <Theory>
+    <InlineData(True, "检测到背包为空")>
+    <InlineData(False, "0x1:解密失败！")>
+    Public Sub EmptyBagOrDamagedSaveStopsAndLeavesSave(packed As Boolean, message As String)
+        If packed Then WriteSave(Name, Save({})) Else IO.File.WriteAllBytes(SavePath(Name), Save({Item(0, 276, 1)}))
+        Dim before = IO.File.ReadAllBytes(SavePath(Name))
         Try
             Using form = NewForm()
                 Find(Of TextBox)(form, "TextBox1").Text = Name
                 Find(Of NumericUpDown)(form, "NumericUpDown00").Value = 5
-                Assert.StartsWith("检测到背包为空", Assert.Single(Click(form, "ButtonBagCode")))
+                Assert.StartsWith(message, Assert.Single(Click(form, "ButtonBagCode")))
             End Using
-            Assert.Equal(packed, IO.File.ReadAllBytes(SavePath(Name)))
-            Assert.False(IO.File.Exists(SavePath(Name, "")))
+            Assert.Equal(before, IO.File.ReadAllBytes(SavePath(Name)))
+            Assert.False(IO.File.Exists(SavePath(Name, ".gz")))
+            If packed Then Assert.False(IO.File.Exists(SavePath(Name, "")))
         Finally
             DeleteSave(Name)
         End Try

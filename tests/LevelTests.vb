@@ -24,8 +24,9 @@ Public Class LevelTests
     <InlineData("4", "abc", "输入的内容不是数字")>
     <InlineData("-1", "0", "输入的数字过大或过小")>
     <InlineData("4", "2147483646", "输入的数字过大或过小")>
-    Public Sub BadNumberStopsAndLeavesSave(level As String, exp As String, message As String)
-        WriteSave(Name, Save({Item(0, 276, 1)}))
+    <InlineData("4", "49", "存档中找不到", False)>
+    Public Sub BadInputStopsAndLeavesSave(level As String, exp As String, message As String, Optional tool As Boolean = True)
+        WriteSave(Name, Save({Item(0, 276, 1)}, tool:=tool))
         Dim packed = IO.File.ReadAllBytes(SavePath(Name))
         Try
             Using form = NewForm()

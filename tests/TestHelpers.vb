@@ -61,10 +61,10 @@ Module TestHelpers
             .Concat(Tag(2, "id", BigEndian(id, 2))).Concat(Tag(1, "Count", count)).Concat({0}).ToArray()
     End Function
 
-    ''' <summary>An unpacked save: tool_exp, tool_level, the Inventory list, the 51-byte mite block when asked, the sacred_ tag and more tags after it.</summary>
-    Function Save(items As Byte()(), Optional mite As Boolean = True, Optional level As Integer = 1, Optional exp As Integer = 99) As Byte()
+    ''' <summary>An unpacked save: tool_exp and tool_level when asked, the Inventory list, the 51-byte mite block when asked, the sacred_ tag and more tags after it.</summary>
+    Function Save(items As Byte()(), Optional mite As Boolean = True, Optional level As Integer = 1, Optional exp As Integer = 99, Optional tool As Boolean = True) As Byte()
         Dim data As New List(Of Byte)({&H76, 0, 0})
-        data.AddRange(Tag(3, "tool_exp", BigEndian(exp, 4)).Concat(Tag(3, "tool_level", BigEndian(level, 4))))
+        If tool Then data.AddRange(Tag(3, "tool_exp", BigEndian(exp, 4)).Concat(Tag(3, "tool_level", BigEndian(level, 4))))
         data.AddRange(Tag(9, "Inventory", New Byte() {&H76}.Concat(BigEndian(items.Length, 4)).Concat(items.SelectMany(Function(i) i)).ToArray()))
         If mite Then data.AddRange(Tag(10, "mite", Tag(3, "magic", BigEndian(2, 4)).Concat(Tag(3, "enchant", BigEndian(5, 4))).Concat(Tag(3, "durability", BigEndian(250, 4))).Concat({0}).ToArray()))
         data.AddRange(Tag(3, "sacred_enchant_count", BigEndian(7, 4)))
