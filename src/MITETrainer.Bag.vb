@@ -13,8 +13,8 @@ Partial Public Class MITETrainer
     Public MagicMod(50) As Byte
 
     ''' <summary>
-    ''' Output is the bytes up to StartTime4, then one rebuilt record group per non-empty slot, then
-    ''' an optional 51-byte block, then every byte from StartTime to the end of the old data.
+    ''' Output is the bytes up to HeadEnd, then one rebuilt record group per non-empty slot, then
+    ''' an optional 51-byte block, then every byte from TailStart to the end of the old data.
     ''' </summary>
     Private Sub ButtonBagCode_Click(sender As Object, e As EventArgs) Handles ButtonBagCode.Click
         Dim startDateTime As DateTime = Now
@@ -23,19 +23,19 @@ Partial Public Class MITETrainer
         PathA = Application.StartupPath
         NameA = TextBox1.Text
         '解压
-        Dim Path1 As String = PathA + "\" + NameA
-        Dim Path2 As String = PathA & "\" & NameA & ".dat"
-        Dim StartTime3 As Long, StartTime4 As Long, StartTime5 As Long, StartTime As Long
+        Dim RawPath As String = PathA + "\" + NameA
+        Dim DatPath As String = PathA & "\" & NameA & ".dat"
+        Dim BagCountAt As Long, HeadEnd As Long, BagEnd As Long, TailStart As Long
         Try
             ' The .dat is renamed to .gz only so DecompressFile can take it, then renamed back, so
             ' the packed save keeps its name; if any step throws, the message is shown, a .gz left
             ' by the first step is renamed back to .dat and the run stops.
-            My.Computer.FileSystem.RenameFile(Path2, NameA & ".gz")
-            DecompressFile(PathA & "\" & NameA & ".gz", Path1)
+            My.Computer.FileSystem.RenameFile(DatPath, NameA & ".gz")
+            DecompressFile(PathA & "\" & NameA & ".gz", RawPath)
             My.Computer.FileSystem.RenameFile(PathA & "\" & NameA & ".gz", NameA & ".dat")
         Catch ex As Exception
             MsgBox("0x1:解密失败！")
-            If My.Computer.FileSystem.FileExists(PathA & "\" & NameA & ".gz") And Not My.Computer.FileSystem.FileExists(Path2) Then My.Computer.FileSystem.RenameFile(PathA & "\" & NameA & ".gz", NameA & ".dat")
+            If My.Computer.FileSystem.FileExists(PathA & "\" & NameA & ".gz") And Not My.Computer.FileSystem.FileExists(DatPath) Then My.Computer.FileSystem.RenameFile(PathA & "\" & NameA & ".gz", NameA & ".dat")
             Exit Sub
         End Try
         TextBoxInfo.AppendText(TimeOfDay & " 解密" + vbCrLf)
@@ -46,49 +46,49 @@ Partial Public Class MITETrainer
         ' Every byte becomes a two-digit uppercase hex string so the searches below can compare
         ' text, e.g. byte 10 gives Hex "A", padded to "0A".
         Dim M(0) As Byte
-        M = My.Computer.FileSystem.ReadAllBytes(Path1)
-        Dim bcd As Long
+        M = My.Computer.FileSystem.ReadAllBytes(RawPath)
+        Dim LastIndex As Long
         Dim aa1End As Long, aa3Start As Long
         Dim c As Long, d As Long
-        Dim adTimes As String
-        Dim Rishu As Integer, Counting1 As Integer, RepeatTime As Integer, NeedSet As Integer
-        bcd = UBound(M)
-        Dim HEXs(bcd) As String
-        For a As Long = 0 To bcd
-            adTimes = Hex(M(a))
-            If Len(adTimes) = 1 Then adTimes = "0" + adTimes
-            HEXs(a) = adTimes
+        Dim ByteHex As String
+        Dim SlotIndex As Integer, Counting1 As Integer, RepeatTime As Integer, NeedSet As Integer
+        LastIndex = UBound(M)
+        Dim HEXs(LastIndex) As String
+        For a As Long = 0 To LastIndex
+            ByteHex = Hex(M(a))
+            If Len(ByteHex) = 1 Then ByteHex = "0" + ByteHex
+            HEXs(a) = ByteHex
         Next
         aa1End = 0
-        ' Starting at 50 keeps the Rishu - 42 lookup in range; the loop stops 50 bytes before the
-        ' end and has no exit on a hit, so the last match wins.
-        For Rishu = 50 To UBound(M)
-            If Rishu + 50 = UBound(M) Then Exit For
-            If HEXs(Rishu) = "04" And HEXs(Rishu + 1) = "53" And HEXs(Rishu + 2) = "6C" And HEXs(Rishu + 3) = "6F" And HEXs(Rishu + 4) = "74" And HEXs(Rishu + 5) = "00" And HEXs(Rishu - 42) = "09" Then
-                aa1End = Rishu + 11
-                aa3Start = Rishu - 15
-                c = Rishu - 3
+        ' Starting at 50 keeps the SlotIndex - 42 lookup in range; the loop stops 50 bytes before
+        ' the end and has no exit on a hit, so the last match wins.
+        For SlotIndex = 50 To UBound(M)
+            If SlotIndex + 50 = UBound(M) Then Exit For
+            If HEXs(SlotIndex) = "04" And HEXs(SlotIndex + 1) = "53" And HEXs(SlotIndex + 2) = "6C" And HEXs(SlotIndex + 3) = "6F" And HEXs(SlotIndex + 4) = "74" And HEXs(SlotIndex + 5) = "00" And HEXs(SlotIndex - 42) = "09" Then
+                aa1End = SlotIndex + 11
+                aa3Start = SlotIndex - 15
+                c = SlotIndex - 3
             End If
         Next
-        StartTime = 0
-        StartTime4 = 0
+        TailStart = 0
+        HeadEnd = 0
         ' Both patterns are checked at every position and the last hit of each wins; stopping 50
         ' bytes short keeps a + 7 inside the table.
         For a As Integer = 0 To UBound(M)
             If a + 50 = UBound(M) Then Exit For
             If HEXs(a) = "09" And HEXs(a + 1) = "49" And HEXs(a + 2) = "6E" And HEXs(a + 3) = "76" And HEXs(a + 4) = "65" And HEXs(a + 5) = "6E" And HEXs(a + 6) = "74" And HEXs(a + 7) = "6F" Then
-                StartTime4 = a + 16 'byte值：CoinBag数目结束
-                StartTime3 = a + 14
-                StartTime5 = StartTime4 + 55 'byte值：结束值
+                HeadEnd = a + 16 'byte值：CoinBag数目结束
+                BagCountAt = a + 14
+                BagEnd = HeadEnd + 55 'byte值：结束值
             End If
             If HEXs(a) = "14" And HEXs(a + 1) = "73" And HEXs(a + 2) = "61" And HEXs(a + 3) = "63" And HEXs(a + 4) = "72" And HEXs(a + 5) = "65" And HEXs(a + 6) = "64" And HEXs(a + 7) = "5F" Then
-                StartTime = a 'byte值：背包开始
+                TailStart = a 'byte值：背包开始
             End If
         Next
         TextBoxInfo.AppendText(TimeOfDay & " 读取" + vbCrLf)
         ' A 00 count byte means nothing is to be rebuilt, so the unpacked copy is deleted and the
         ' run stops before anything is written; the .dat was already renamed back above.
-        If HEXs(StartTime3) = "00" Then
+        If HEXs(BagCountAt) = "00" Then
             TextBoxInfo.AppendText(TimeOfDay & " 中断" + vbCrLf)
             If My.Computer.FileSystem.FileExists(Application.StartupPath + "\" + NameA) Then
                 My.Computer.FileSystem.DeleteFile(Application.StartupPath + "\" + NameA)
@@ -96,123 +96,123 @@ Partial Public Class MITETrainer
             MsgBox("检测到背包为空，写入过程中断", 1, "中断")
             Exit Sub
         End If
-        ' b keeps KeyLength + 1 bytes, from StartTime through the last byte, for the tail; the
-        ' truncation below then drops everything after StartTime4, so the old slot bytes between
+        ' Tail keeps TailUBound + 1 bytes, from TailStart through the last byte; the
+        ' truncation below then drops everything after HeadEnd, so the old slot bytes between
         ' the two marks are never copied.
-        Dim KeyLength = bcd - StartTime
-        Dim b(KeyLength) As Byte
-        For d = 0 To KeyLength
-            b(d) = M(StartTime + d)
+        Dim TailUBound = LastIndex - TailStart
+        Dim Tail(TailUBound) As Byte
+        For d = 0 To TailUBound
+            Tail(d) = M(TailStart + d)
         Next
-        Array.Copy(M, StartTime - 51, MagicMod, 0, 51)
-        ReDim Preserve M(StartTime4)
-        bcd = StartTime4
+        Array.Copy(M, TailStart - 51, MagicMod, 0, 51)
+        ReDim Preserve M(HeadEnd)
+        LastIndex = HeadEnd
         '开始循环写入
         Dim BagSize As Integer = 0
         Dim Texts As String = ""
         Dim Randoms As New Random
         ' Each record below appends a header array (hex strings turned into bytes), then grows M
         ' by a few more bytes that ReDim Preserve fills with zeros, and sets some of those bytes
-        ' by their offset from the new end bcd.
-        For Rishu = 0 To 39 '直接循环40下，写入各个栏位的属性
-            If NEUD(Rishu).Value <> 0 Then
+        ' by their offset from the new end LastIndex.
+        For SlotIndex = 0 To 39 '直接循环40下，写入各个栏位的属性
+            If NEUD(SlotIndex).Value <> 0 Then
                 BagSize = BagSize + 1
                 '增加hexs缓存长度
                 Counting1 = UBound(BAGdamage)
                 ' Damage record: header, then 6 extra bytes that stay zero apart from 7E in the
                 ' last one.
-                ReDim Preserve M(bcd + Counting1 + 1)
+                ReDim Preserve M(LastIndex + Counting1 + 1)
                 For RepeatTime = 0 To Counting1
-                    M(bcd + RepeatTime + 1) = Convert.ToByte(BAGdamage(RepeatTime), 16)
+                    M(LastIndex + RepeatTime + 1) = Convert.ToByte(BAGdamage(RepeatTime), 16)
                 Next
-                bcd = bcd + Counting1 + 1 + 6 'last bytes's'
-                ReDim Preserve M(bcd)
-                M(bcd - 1) = Convert.ToByte("7E", 16)
+                LastIndex = LastIndex + Counting1 + 1 + 6 'last bytes's'
+                ReDim Preserve M(LastIndex)
+                M(LastIndex - 1) = Convert.ToByte("7E", 16)
                 '增加hexs缓存长度
                 Counting1 = UBound(BAGsubtype)
                 ' Subtype record: header, then 4 extra bytes ending in 7F; only ID 58 also sets
                 ' the byte before it to 0A.
-                ReDim Preserve M(bcd + Counting1 + 1)
+                ReDim Preserve M(LastIndex + Counting1 + 1)
                 For RepeatTime = 0 To Counting1
-                    M(bcd + RepeatTime + 1) = Convert.ToByte(BAGsubtype(RepeatTime), 16)
+                    M(LastIndex + RepeatTime + 1) = Convert.ToByte(BAGsubtype(RepeatTime), 16)
                 Next
-                bcd = bcd + Counting1 + 1 + 4 'last bytes's'
-                ReDim Preserve M(bcd)
-                M(bcd - 1) = Convert.ToByte("7F", 16)
+                LastIndex = LastIndex + Counting1 + 1 + 4 'last bytes's'
+                ReDim Preserve M(LastIndex)
+                M(LastIndex - 1) = Convert.ToByte("7F", 16)
                 '写入slot属性
-                If Math.Abs(NEUD(Rishu).Value) = 58 Then M(bcd - 2) = Convert.ToByte("0A", 16)
+                If Math.Abs(NEUD(SlotIndex).Value) = 58 Then M(LastIndex - 2) = Convert.ToByte("0A", 16)
                 Counting1 = UBound(BAGSlot)
-                ReDim Preserve M(bcd + Counting1 + 1)
+                ReDim Preserve M(LastIndex + Counting1 + 1)
                 For RepeatTime = 0 To Counting1
-                    M(bcd + RepeatTime + 1) = Convert.ToByte(BAGSlot(RepeatTime), 16)
+                    M(LastIndex + RepeatTime + 1) = Convert.ToByte(BAGSlot(RepeatTime), 16)
                 Next
-                bcd = bcd + Counting1 + 1 + 3 'last bytes's'
-                ReDim Preserve M(bcd)
-                M(bcd - 1) = Convert.ToByte("7E", 16)
+                LastIndex = LastIndex + Counting1 + 1 + 3 'last bytes's'
+                ReDim Preserve M(LastIndex)
+                M(LastIndex - 1) = Convert.ToByte("7E", 16)
                 ' Slot byte: slots 0 to 35 give 00 to 23 in hex, e.g. slot 10 gives "A", padded to
                 ' "0A"; slots 36 to 39 jump to 64 to 67.
-                If Rishu < 36 Then
-                    Texts = Hex(Rishu)
-                ElseIf Rishu = 36 Then
+                If SlotIndex < 36 Then
+                    Texts = Hex(SlotIndex)
+                ElseIf SlotIndex = 36 Then
                     Texts = "64"
-                ElseIf Rishu = 37 Then
+                ElseIf SlotIndex = 37 Then
                     Texts = "65"
-                ElseIf Rishu = 38 Then
+                ElseIf SlotIndex = 38 Then
                     Texts = "66"
-                ElseIf Rishu = 39 Then
+                ElseIf SlotIndex = 39 Then
                     Texts = "67"
                 End If
                 If Len(Texts) = 1 Then Texts = "0" + Texts
-                M(bcd - 2) = Convert.ToByte(Texts, 16)
+                M(LastIndex - 2) = Convert.ToByte(Texts, 16)
                 '增加hexs缓存长度
                 Counting1 = UBound(BAGid)
-                ReDim Preserve M(bcd + Counting1 + 1)
+                ReDim Preserve M(LastIndex + Counting1 + 1)
                 For RepeatTime = 0 To Counting1
-                    M(bcd + RepeatTime + 1) = Convert.ToByte(BAGid(RepeatTime), 16)
+                    M(LastIndex + RepeatTime + 1) = Convert.ToByte(BAGid(RepeatTime), 16)
                 Next
-                bcd = bcd + Counting1 + 1 + 4 'last bytes's'
-                ReDim Preserve M(bcd)
-                M(bcd - 1) = Convert.ToByte("7F", 16)
-                ' The ID is padded to four hex digits and split big-endian into bcd - 3 and bcd -
-                ' 2, e.g. 58 gives "003A": step 1 writes 00 at bcd - 3, and step 3 writes 3A at
-                ' bcd - 2.
-                Texts = Hex(Math.Abs(NEUD(Rishu).Value))
+                LastIndex = LastIndex + Counting1 + 1 + 4 'last bytes's'
+                ReDim Preserve M(LastIndex)
+                M(LastIndex - 1) = Convert.ToByte("7F", 16)
+                ' The ID is padded to four hex digits and split big-endian into LastIndex - 3 and
+                ' LastIndex - 2, e.g. 58 gives "003A": step 1 writes 00 at LastIndex - 3, and step 3
+                ' writes 3A at LastIndex - 2.
+                Texts = Hex(Math.Abs(NEUD(SlotIndex).Value))
                 For RepeatTime = 1 To 4 - Len(Texts)
                     Texts = "0" + Texts
                 Next
                 For RepeatTime = 1 To 4 Step 2
-                    M(bcd - (7 - RepeatTime) / 2) = Convert.ToByte(Mid(Texts, RepeatTime, 2), 16)
+                    M(LastIndex - (7 - RepeatTime) / 2) = Convert.ToByte(Mid(Texts, RepeatTime, 2), 16)
                 Next
                 '增加hexs缓存长度
                 Counting1 = UBound(BAGCount)
-                ReDim Preserve M(bcd + Counting1 + 1)
+                ReDim Preserve M(LastIndex + Counting1 + 1)
                 For RepeatTime = 0 To Counting1
-                    M(bcd + RepeatTime + 1) = Convert.ToByte(BAGCount(RepeatTime), 16)
+                    M(LastIndex + RepeatTime + 1) = Convert.ToByte(BAGCount(RepeatTime), 16)
                 Next
-                bcd = bcd + Counting1 + 1 + 4 'last bytes's'
-                ReDim Preserve M(bcd)
-                M(bcd - 1) = Convert.ToByte("7D", 16)
-                ' Count record: header, then 4 extra bytes ending in 7D, with the count at bcd -
-                ' 3; two-digit padding covers 0 to 15, and one byte holds up to 255.
-                If NEUD(Rishu).Value > 0 Then
-                    M(bcd - 3) = Convert.ToByte("01", 16)
+                LastIndex = LastIndex + Counting1 + 1 + 4 'last bytes's'
+                ReDim Preserve M(LastIndex)
+                M(LastIndex - 1) = Convert.ToByte("7D", 16)
+                ' Count record: header, then 4 extra bytes ending in 7D, with the count at
+                ' LastIndex - 3; two-digit padding covers 0 to 15, and one byte holds up to 255.
+                If NEUD(SlotIndex).Value > 0 Then
+                    M(LastIndex - 3) = Convert.ToByte("01", 16)
                 Else
                     Texts = Hex(CInt(LabelBagCount.Text))
                     If Len(Texts) = 1 Then Texts = "0" + Texts
-                    M(bcd - 3) = Convert.ToByte(Texts, 16)
+                    M(LastIndex - 3) = Convert.ToByte(Texts, 16)
                 End If
                 ' NeedSet counts matches in ItemIDOnly, so duplicate entries only raise it; any
                 ' match above zero is enough.
                 NeedSet = 0 '检查是否符号要求的ID
                 For RepeatTime = 0 To UBound(ItemIDOnly)
-                    If Math.Abs(NEUD(Rishu).Value) = ItemIDOnly(RepeatTime) Then NeedSet = NeedSet + 1
+                    If Math.Abs(NEUD(SlotIndex).Value) = ItemIDOnly(RepeatTime) Then NeedSet = NeedSet + 1
                 Next
                 ' When the box is ticked and the ID is listed, the count chosen above is replaced
                 ' by Random.Next(1, 65), which gives 1 to 64.
                 If CheckBoxRandom.Checked = True And NeedSet > 0 Then
                     Texts = Hex(Randoms.Next(1, 65))
                     If Len(Texts) = 1 Then Texts = "0" + Texts
-                    M(bcd - 3) = Convert.ToByte(Texts, 16)
+                    M(LastIndex - 3) = Convert.ToByte(Texts, 16)
                 End If
             End If
             '循环写入结束
@@ -220,27 +220,27 @@ Partial Public Class MITETrainer
         ' BagSize counts only the non-empty slots, so 40 full slots write 28 in hex.
         Texts = Hex(BagSize)
         If Len(Texts) = 1 Then Texts = "0" + Texts
-        M(StartTime3) = Convert.ToByte(Texts, 16) '背包写入上限为40 00
+        M(BagCountAt) = Convert.ToByte(Texts, 16) '背包写入上限为40 00
 
 
         '检查是否存在魔法属性
-        If HEXs(StartTime - 51) = "04" And HEXs(StartTime - 50) = "6D" And HEXs(StartTime - 49) = "69" And HEXs(StartTime - 48) = "74" And HEXs(StartTime - 47) = "65" Then
-            M(bcd - 1) = Convert.ToByte("76", 16)
-            bcd = bcd + 51
-            ReDim Preserve M(bcd)
+        If HEXs(TailStart - 51) = "04" And HEXs(TailStart - 50) = "6D" And HEXs(TailStart - 49) = "69" And HEXs(TailStart - 48) = "74" And HEXs(TailStart - 47) = "65" Then
+            M(LastIndex - 1) = Convert.ToByte("76", 16)
+            LastIndex = LastIndex + 51
+            ReDim Preserve M(LastIndex)
             For RepeatTime = 0 To 50
-                M(bcd - (50 - RepeatTime)) = MagicMod(RepeatTime)
+                M(LastIndex - (50 - RepeatTime)) = MagicMod(RepeatTime)
             Next
         End If
 
-        ' Writing is sized to hold both arrays, since UBound(M) + UBound(b) + 1 is one less than
+        ' Writing is sized to hold both arrays, since UBound(M) + UBound(Tail) + 1 is one less than
         ' their total length.
-        Dim Writing(UBound(M) + UBound(b) + 1) As Byte '缓存空间检查
+        Dim Writing(UBound(M) + UBound(Tail) + 1) As Byte '缓存空间检查
         For Counting1 = 0 To UBound(M)
             Writing(Counting1) = M(Counting1)
         Next
-        For Counting1 = 0 To UBound(b)
-            Writing(UBound(M) + 1 + Counting1) = b(Counting1)
+        For Counting1 = 0 To UBound(Tail)
+            Writing(UBound(M) + 1 + Counting1) = Tail(Counting1)
         Next
         TextBoxInfo.AppendText(TimeOfDay & " 写入" + vbCrLf)
         If My.Computer.FileSystem.FileExists(Application.StartupPath + "\" + NameA) Then
@@ -251,8 +251,8 @@ Partial Public Class MITETrainer
         Try
             ' Packing mirrors unpacking: the raw file is packed to .gz, the old .dat is removed,
             ' the .gz is renamed to .dat, and then the raw copy is deleted.
-            CompressFile(Path1, PathA & "\" & NameA & ".gz")
-            If My.Computer.FileSystem.FileExists(Path2) Then My.Computer.FileSystem.DeleteFile(Path2)
+            CompressFile(RawPath, PathA & "\" & NameA & ".gz")
+            If My.Computer.FileSystem.FileExists(DatPath) Then My.Computer.FileSystem.DeleteFile(DatPath)
             My.Computer.FileSystem.RenameFile(PathA & "\" & NameA & ".gz", NameA & ".dat")
             If My.Computer.FileSystem.FileExists(Application.StartupPath + "\" + NameA) Then My.Computer.FileSystem.DeleteFile(Application.StartupPath + "\" + NameA)
         Catch ex As Exception
@@ -261,11 +261,11 @@ Partial Public Class MITETrainer
             Exit Sub
         End Try
         TextBoxInfo.AppendText(TimeOfDay & " 完成" + vbCrLf)
-        Dim expiredTime As DateTime = Now
-        Dim timespand = expiredTime.Subtract(startDateTime)
+        Dim endDateTime As DateTime = Now
+        Dim timespand = endDateTime.Subtract(startDateTime)
         Dim dtime As DateTime = DateTime.FromOADate(timespand.TotalMilliseconds)
         Dim result = Format(dtime.ToOADate(), "0.00 ")
-        Dim dtSpan1 As TimeSpan = expiredTime - startDateTime
+        Dim dtSpan1 As TimeSpan = endDateTime - startDateTime
         Dim dtSpan2 As String = dtSpan1.ToString()
         Dim timeHours, timeMinutes, timeSeconds, timeMilliseconds As String
         ' For spans under a day, TimeSpan text reads hh:mm:ss.fffffff, so the fixed Mid offsets
@@ -299,15 +299,15 @@ Partial Public Class MITETrainer
         ' Only slots 0 to 35 are flipped; slots 36 to 39 keep their sign. Negating the absolute
         ' value keeps the ID and switches the slot to the label's count, and repeat clicks change
         ' nothing.
-        For Rishu = 0 To 35 '直接循环36下，写入各个栏位的属性
-            NEUD(Rishu).Value = 0 - Math.Abs(NEUD(Rishu).Value)
+        For SlotIndex = 0 To 35 '直接循环36下，写入各个栏位的属性
+            NEUD(SlotIndex).Value = 0 - Math.Abs(NEUD(SlotIndex).Value)
         Next
     End Sub
 
     Private Sub ButtonBagALLplus_Click(sender As Object, e As EventArgs) Handles ButtonBagALLplus.Click
         ' Taking the absolute value keeps each ID and sets slots 0 to 35 back to a count of 01.
-        For Rishu = 0 To 35 '直接循环36下，写入各个栏位的属性
-            NEUD(Rishu).Value = Math.Abs(NEUD(Rishu).Value)
+        For SlotIndex = 0 To 35 '直接循环36下，写入各个栏位的属性
+            NEUD(SlotIndex).Value = Math.Abs(NEUD(SlotIndex).Value)
         Next
     End Sub
 
