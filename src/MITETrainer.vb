@@ -24,17 +24,17 @@ Partial Public Class MITETrainer
 
     Private Sub ButtonTest_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonTest.Click
         TextBoxInfo.Text = ""
-        Dim slot0, slot1, ZJLVL As Long, ZJLVLs As String = ""
+        Dim ExpOffset, LevelOffset, ZJLVL As Long, ZJLVLs As String = ""
         TextBoxInfo.AppendText("开始修改" & vbNewLine)
         ZJLVL = 0
         PathA = Application.StartupPath
         NameA = TextBox1.Text
-        Dim OldPath As String = PathA & "\" & NameA
-        Dim NewPath As String = PathA & "\" & NameA & ".dat"
-        Dim NewPath2 As String = PathA & "\" & NameA & ".gz"
+        Dim RawPath As String = PathA & "\" & NameA
+        Dim DatPath As String = PathA & "\" & NameA & ".dat"
+        Dim GzPath As String = PathA & "\" & NameA & ".gz"
         ' Only the .dat file is required to exist; the decompressed file and the .gz name are made
         ' from it below.
-        If My.Computer.FileSystem.FileExists(NewPath) <> True Then
+        If My.Computer.FileSystem.FileExists(DatPath) <> True Then
             TextBoxInfo.AppendText(TimeOfDay & " 中断于找不到文件")
             MsgBox("程序目录找不到 " & NameA & ".dat，请确认填写正确的名字。")
             Exit Sub
@@ -43,16 +43,16 @@ Partial Public Class MITETrainer
             ' The .dat file is renamed to .gz before DecompressFile reads it, and the raw output
             ' goes to the path without an extension. The name is then set back to .dat, also when
             ' unpacking fails.
-            My.Computer.FileSystem.RenameFile(NewPath, NameA & ".gz")
-            DecompressFile(NewPath2, OldPath)
-            My.Computer.FileSystem.RenameFile(NewPath2, NameA & ".dat")
+            My.Computer.FileSystem.RenameFile(DatPath, NameA & ".gz")
+            DecompressFile(GzPath, RawPath)
+            My.Computer.FileSystem.RenameFile(GzPath, NameA & ".dat")
 
         Catch ex As Exception
             MsgBox("0x1:解密失败！")
-            If My.Computer.FileSystem.FileExists(NewPath2) And Not My.Computer.FileSystem.FileExists(NewPath) Then My.Computer.FileSystem.RenameFile(NewPath2, NameA & ".dat")
+            If My.Computer.FileSystem.FileExists(GzPath) And Not My.Computer.FileSystem.FileExists(DatPath) Then My.Computer.FileSystem.RenameFile(GzPath, NameA & ".dat")
             Exit Sub
         End Try
-        Dim BinaryNameA() As Byte = My.Computer.FileSystem.ReadAllBytes(OldPath)
+        Dim BinaryNameA() As Byte = My.Computer.FileSystem.ReadAllBytes(RawPath)
         Dim Hexs As String = ""
         ' EveryHex runs alongside the byte array, holding each byte as a two-digit uppercase hex
         ' string. The padding is what lets a byte such as 8 match "08".
@@ -63,7 +63,7 @@ Partial Public Class MITETrainer
             EveryHex(I) = Hexs
         Next
         ' The loop stops when I + 8 reaches the last index, so I + 7 never leaves the array. A
-        ' later match overwrites an earlier slot, so the last occurrence of each marker wins.
+        ' later match overwrites an earlier offset, so the last occurrence of each marker wins.
         For I = 0 To UBound(BinaryNameA)
             If I + 8 = UBound(BinaryNameA) Then
                 Exit For
@@ -71,17 +71,17 @@ Partial Public Class MITETrainer
             If EveryHex(I) = "08" And EveryHex(I + 1) = "74" And EveryHex(I + 2) = "6F" And EveryHex(I + 3) = "6F" _
             And EveryHex(I + 4) = "6C" And EveryHex(I + 5) = "5F" And EveryHex(I + 6) = "65" And EveryHex(I + 7) = "78" Then
                 ' The value starts one byte after the eight-byte marker; a marker at index 100
-                ' gives slot0 = 109.
-                slot0 = I + 9
+                ' gives ExpOffset = 109.
+                ExpOffset = I + 9
             End If
             If EveryHex(I) = "0A" And EveryHex(I + 1) = "74" And EveryHex(I + 2) = "6F" And EveryHex(I + 3) = "6F" _
             And EveryHex(I + 4) = "6C" And EveryHex(I + 5) = "5F" And EveryHex(I + 6) = "6C" And EveryHex(I + 7) = "65" Then
                 ' This value starts three bytes after its eight-byte marker; a marker at index 200
-                ' gives slot1 = 211.
-                slot1 = I + 11
+                ' gives LevelOffset = 211.
+                LevelOffset = I + 11
             End If
         Next
-        If slot0 = 0 Or slot1 = 0 Then
+        If ExpOffset = 0 Or LevelOffset = 0 Then
             TextBoxInfo.AppendText(TimeOfDay & " 中断：找不到数值")
             MsgBox("存档中找不到 tool_level 或 tool_exp", , "中断")
             Exit Sub
@@ -103,7 +103,7 @@ Partial Public Class MITETrainer
         If ZJLVL >= 0 And ZJLVL < 2147483646 Then
             ' Each number is written as four big-endian bytes. For 300, Hex gives "12C", which is
             ' padded to "0000012C", and I = 1, 3, 5, 7 writes 00 00 01 2C at offsets 0 to 3 from
-            ' the slot.
+            ' the offset.
             ZJLVLs = Hex(ZJLVL) '微调数值
             If Len(ZJLVLs) < 8 Then
                 For I = 1 To (8 - Len(ZJLVLs))
@@ -111,7 +111,7 @@ Partial Public Class MITETrainer
                 Next
             End If
             For I = 1 To 8 Step 2
-                BinaryNameA(slot1 + (I - 1) / 2) = Convert.ToByte(Mid(ZJLVLs, I, 2), 16)
+                BinaryNameA(LevelOffset + (I - 1) / 2) = Convert.ToByte(Mid(ZJLVLs, I, 2), 16)
             Next
         Else
             TextBoxInfo.AppendText(TimeOfDay & " 中断：超出范围")
@@ -128,7 +128,7 @@ Partial Public Class MITETrainer
                 Next
             End If
             For I = 1 To 8 Step 2
-                BinaryNameA(slot0 + (I - 1) / 2) = Convert.ToByte(Mid(ZJLVLs, I, 2), 16)
+                BinaryNameA(ExpOffset + (I - 1) / 2) = Convert.ToByte(Mid(ZJLVLs, I, 2), 16)
             Next
         Else
             TextBoxInfo.AppendText(TimeOfDay & " 中断：超出范围")
@@ -144,9 +144,9 @@ Partial Public Class MITETrainer
             ' The old .dat file must be gone before the new .gz can be renamed to .dat, and is
             ' deleted only once the .gz is written. The raw file is removed only after
             ' compression and renaming succeed.
-            CompressFile(OldPath, NewPath2)
-            If My.Computer.FileSystem.FileExists(NewPath) = True Then My.Computer.FileSystem.DeleteFile(NewPath)
-            My.Computer.FileSystem.RenameFile(NewPath2, NameA & ".dat")
+            CompressFile(RawPath, GzPath)
+            If My.Computer.FileSystem.FileExists(DatPath) = True Then My.Computer.FileSystem.DeleteFile(DatPath)
+            My.Computer.FileSystem.RenameFile(GzPath, NameA & ".dat")
             If My.Computer.FileSystem.FileExists(Application.StartupPath & "\" & NameA) = True Then My.Computer.FileSystem.DeleteFile(Application.StartupPath & "\" & NameA)
         Catch ex As Exception
             TextBoxInfo.AppendText(TimeOfDay & " 中断：加密失败")
