@@ -262,9 +262,6 @@ Partial Public Class MITETrainer
         End Try
         TextBoxInfo.AppendText(TimeOfDay & " 完成" + vbCrLf)
         Dim endDateTime As DateTime = Now
-        Dim timespand = endDateTime.Subtract(startDateTime)
-        Dim dtime As DateTime = DateTime.FromOADate(timespand.TotalMilliseconds)
-        Dim result = Format(dtime.ToOADate(), "0.00 ")
         Dim dtSpan1 As TimeSpan = endDateTime - startDateTime
         Dim dtSpan2 As String = dtSpan1.ToString()
         Dim timeHours, timeMinutes, timeSeconds, timeMilliseconds As String

@@ -161,13 +161,6 @@ Partial Public Class MITETrainer
         ' Experience is the selected multiplier times (level + 1) minus 1; a multiplier of 10 and
         ' level 4 give 49.
         TextBoxZJexp.Text = ComboBoxZJ.SelectedItem * (CDbl(TextBoxZJlvl.Text) + 1) - 1
-        Dim Hexs As String
-        Hexs = Hex(TextBoxZJexp.Text)
-        If Len(Hexs) = 1 Then
-            Hexs = "0" & Hexs
-        ElseIf Len(Hexs) = 3 Then
-            Hexs = "0" & Hexs
-        End If
     End Sub
     Private Sub ButtonCodeOUT_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonCodeOUT.Click
         Dim CodeTexts As String = ""
